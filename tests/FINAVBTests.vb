@@ -49,7 +49,7 @@ Public Class FINAVBTests
         Dim titles = Choose(folder, main.BTLOCK)
         Assert.True(Directory.Exists(folder))
         Assert.Equal(0, main.PBAR.Value)
-        Assert.Equal(2, titles.Count)
+        Assert.Equal(2, titles.Count) ' the folder dialog, then the error message
     End Sub
 
     <Fact>

@@ -2,8 +2,6 @@
 ' A skinning engine is not rebuilt here: this component keeps what alreZo hands it and applies no
 ' skin, so the windows keep their plain look. It holds no licence and checks none.
 
-Imports System.ComponentModel
-
 Public Class VisualStyler
     Inherits Component
     Implements ISupportInitialize
