@@ -80,7 +80,7 @@ Public Class FINAVB
                 ' "D:\Data.{2559a1f2-21d7-11d4-bdaf-00c04f60b9f0}", and that name goes back to
                 ' "D:\Data".
                 If FDIRBROW.SelectedPath.LastIndexOf(".{") = -1 Then
-                    If fldr.Root.Equals(fldr.Parent.FullName) = False Then
+                    If fldr.Root.FullName.Equals(fldr.Parent.FullName) = False Then
                         ' MoveTo renames the folder in place under the same parent. It fails if
                         ' the target name already exists.
                         fldr.MoveTo(fldr.Parent.FullName & "\" & fldr.Name & status)
@@ -132,7 +132,7 @@ Public Class FINAVB
                 movdes = fldr.Parent.FullName & fldr.Name
                 PBAR.Value = 0
                 If FDIRBROW.SelectedPath.LastIndexOf(".{") = -1 Then
-                    If fldr.Root.Equals(fldr.Parent.FullName) = False Then
+                    If fldr.Root.FullName.Equals(fldr.Parent.FullName) = False Then
                         fldr.MoveTo(fldr.Parent.FullName & "\" & fldr.Name & status)
                     Else
                         fldr.MoveTo(fldr.Parent.FullName & fldr.Name & status)
