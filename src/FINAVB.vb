@@ -168,11 +168,15 @@ Public Class FINAVB
             ' Trailing whitespace is trimmed before the path is used.
             Dim pathnya As String = FDIRBROW.SelectedPath.TrimEnd()
 
-            Dim DirShow As New DirectoryInfo(pathnya)
-            ' Assigning Hidden replaces the existing attributes instead of adding to them.
-            DirShow.Attributes = FileAttributes.Hidden
-            berhasilhidden() 'keterangan
-            putarcbar()
+            Try
+                Dim DirShow As New DirectoryInfo(pathnya)
+                ' Hidden is added to the existing attributes.
+                DirShow.Attributes = DirShow.Attributes Or FileAttributes.Hidden
+                berhasilhidden() 'keterangan
+                putarcbar()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
     End Sub
 
@@ -186,11 +190,15 @@ Public Class FINAVB
             End If
             Dim pathnya As String = FDIRBROW.SelectedPath.TrimEnd()
 
-            Dim DirShow As New DirectoryInfo(pathnya)
-            ' Normal clears every attribute, including Hidden, ReadOnly and System.
-            DirShow.Attributes = FileAttributes.Normal
-            berhasilvisible() 'keterangan
-            putarcbar()
+            Try
+                Dim DirShow As New DirectoryInfo(pathnya)
+                ' Only Hidden is cleared; ReadOnly, System and the others stay.
+                DirShow.Attributes = DirShow.Attributes And Not FileAttributes.Hidden
+                berhasilvisible() 'keterangan
+                putarcbar()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
     End Sub
 

@@ -53,13 +53,14 @@ Public Class FINAVBTests
     End Sub
 
     <Fact>
-    Sub HideAndUnhideReplaceTheAttributes()
+    Sub HideAndUnhideKeepTheOtherAttributesAndShowErrors()
         Dim info = Directory.CreateDirectory(folder)
         For Each button In {main.BTHIDE, main.BTUNHIDE}
             info.Attributes = FileAttributes.ReadOnly
             Choose(folder, button)
             info.Refresh()
-            Assert.Equal(FileAttributes.Directory, info.Attributes)
+            Assert.Equal(FileAttributes.Directory Or FileAttributes.ReadOnly, info.Attributes)
+            Assert.Equal(2, Choose(folder & "-gone", button).Count) ' the folder dialog, then the error message
         Next
     End Sub
 
