@@ -27,7 +27,7 @@ Partial Class FINAVB
         Me.TPATH = New System.Windows.Forms.TextBox()
         Me.CMENU = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SetPasswordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PBAR = New System.Windows.Forms.ProgressBar()
         Me.FDIRBROW = New System.Windows.Forms.FolderBrowserDialog()
         Me.CPBAR = New DevComponents.DotNetBar.Controls.CircularProgress()
@@ -63,7 +63,7 @@ Partial Class FINAVB
         '
         'CMENU
         '
-        Me.CMENU.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LockToolStripMenuItem, Me.UnlockToolStripMenuItem, Me.ToolStripSeparator1, Me.TMSEMBUNYIKAN, Me.TMUNSEMBUNYIKAN, Me.ToolStripSeparator2, Me.ToolStripMenuItem1, Me.HelpToolStripMenuItem})
+        Me.CMENU.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LockToolStripMenuItem, Me.UnlockToolStripMenuItem, Me.ToolStripSeparator1, Me.TMSEMBUNYIKAN, Me.TMUNSEMBUNYIKAN, Me.ToolStripSeparator2, Me.SetPasswordToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.CMENU.Name = "CMENU"
         Me.CMENU.Size = New System.Drawing.Size(181, 148)
         '
@@ -73,12 +73,12 @@ Partial Class FINAVB
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(177, 6)
         '
-        'ToolStripMenuItem1
+        'SetPasswordToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(180, 22)
-        Me.ToolStripMenuItem1.Text = "Set &Password"
+        Me.SetPasswordToolStripMenuItem.Name = "SetPasswordToolStripMenuItem"
+        Me.SetPasswordToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
+        Me.SetPasswordToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.SetPasswordToolStripMenuItem.Text = "Set &Password"
         '
         'PBAR
         '
@@ -260,7 +260,7 @@ Partial Class FINAVB
     Friend WithEvents UnlockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetPasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BTHIDE As System.Windows.Forms.Button
     Friend WithEvents BTUNHIDE As System.Windows.Forms.Button
     Friend WithEvents CPBAR As DevComponents.DotNetBar.Controls.CircularProgress

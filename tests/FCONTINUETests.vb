@@ -2,7 +2,7 @@ Public Class FCONTINUETests
     Private ReadOnly main As alreZo.FINAVB = ShownFINAVB()
 
     Private Function OpenedFromMenu() As alreZo.FCONTINUE
-        main.ToolStripMenuItem1.PerformClick()
+        main.SetPasswordToolStripMenuItem.PerformClick()
         Return Application.OpenForms.OfType(Of alreZo.FCONTINUE).Single()
     End Function
 
